@@ -1,0 +1,425 @@
+Option Explicit On
+Imports System
+Imports System.Windows.Forms
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pldx4 As 神圣四星五星缩水工具.panelex
+    Friend WithEvents plds4 As 神圣四星五星缩水工具.panelex
+    Friend WithEvents pldx5 As 神圣四星五星缩水工具.panelex
+    Friend WithEvents plds5 As 神圣四星五星缩水工具.panelex
+    Friend WithEvents plhezhi5 As 神圣四星五星缩水工具.panelex
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents lblnum As System.Windows.Forms.Label
+    Friend WithEvents cbxstar4 As System.Windows.Forms.RadioButton
+    Friend WithEvents cbxstar5 As System.Windows.Forms.RadioButton
+
+    ''' <summary>
+    ''' Filter settings for one panel: its control name, keep (True) or drop mode, and the ticked
+    ''' values separated by spaces.
+    ''' </summary>
+    Public Structure SSinfo
+        Public name As String
+        Public isliu As Boolean
+        Public value As String
+    End Structure
+
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Ticked texts become filter values, so each checkbox text must be unique within its
+        ' panel. A duplicate shows the panel and checkbox names and aborts the run.
+        For Each ogj As Control In FlowLayoutPanel1.Controls
+            If TypeOf ogj Is panelex Then
+                Dim hs As Hashtable = New Hashtable
+                For Each og3 As Control In ogj.Controls
+                    If TypeOf og3 Is CheckBox Then
+                        If hs.ContainsKey(og3.Text) = False Then
+                            hs.Add(og3.Text, og3.Name)
+                        Else
+                            MsgBox(ogj.Name & "   " & og3.Name)
+                            Exit Sub
+                        End If
+                    End If
+                Next
+
+            End If
+        Next
+
+        For Each ogj As Control In FlowLayoutPanel2.Controls
+            If TypeOf ogj Is panelex Then
+                Dim hs As Hashtable = New Hashtable
+                For Each og3 As Control In ogj.Controls
+                    If TypeOf og3 Is CheckBox Then
+                        If hs.ContainsKey(og3.Text) = False Then
+                            hs.Add(og3.Text, og3.Name)
+                        Else
+                            MsgBox(ogj.Name & "   " & og3.Name)
+                            Exit Sub
+                        End If
+                    End If
+                Next
+
+            End If
+        Next
+        '-------------------------------------------
+        Dim ischecked5 As Boolean = cbxstar5.Checked
+        Dim sstr As String = ""
+        Dim sshe As String = ""
+        Dim i As Integer
+
+        ' The loop below is inclusive, so this gives 100000 candidates in 5-star mode or 10000 in
+        ' 4-star mode.
+        If ischecked5 = True Then
+            i = 99999
+        Else
+            i = 9999
+        End If
+        '---------------------------------------------
+
+        Dim quequelist As List(Of SSinfo) = New List(Of SSinfo)()
+        ' Casts every child to panelex; any other control type placed in these layouts would throw
+        ' here.
+        For Each f As panelex In FlowLayoutPanel1.Controls
+            Dim quequeinfo As SSinfo
+            GetPLstate(f, quequeinfo.isliu, quequeinfo.value)
+            quequeinfo.name = f.Name
+            quequelist.Add(quequeinfo)
+        Next
+
+        For Each f As panelex In FlowLayoutPanel2.Controls
+            Dim quequeinfo As SSinfo
+            GetPLstate(f, quequeinfo.isliu, quequeinfo.value)
+            quequeinfo.name = f.Name
+            quequelist.Add(quequeinfo)
+        Next
+
+        '---------------------------------------------------------------
+        Dim sb As Text.StringBuilder = New System.Text.StringBuilder()
+        Dim k, j As Integer
+        Dim num As Integer = 0
+        Dim shetook As String = ""
+        Dim shetoow As String = ""
+        Dim sheto10 As String = ""
+        Dim shetodd As String = ""
+        Dim shetoxs As String = ""
+        Dim k1 As Integer = 0
+        For k1 = 0 To i
+            If ischecked5 Then
+                ' Leading zeros keep every candidate at full width so the Substring positions line
+                ' up, e.g. 7 becomes "0007".
+                sshe = k1.ToString.PadLeft(5, "0")
+            Else
+                sshe = k1.ToString.PadLeft(4, "0")
+            End If
+
+            Try
+                shetook = ""
+                Dim max1 As Integer = 0
+                ' Span is the largest absolute difference over all digit pairs, e.g. "0379" gives
+                ' 9 - 0 = 9. With at least four digits there is always a pair, so shetook is
+                ' always set.
+                For j = 0 To sshe.Length - 2
+                    For k = sshe.Length - 1 To j + 1 Step -1
+                        Dim num1 As Integer = Math.Abs(Val(sshe.Chars(j)) - Val(sshe.Chars(k)))
+                        If num1.ToString > max1 Then
+                            Dim num2 As Integer = Math.Abs(Val(sshe.Chars(j)) - Val(sshe.Chars(k)))
+                            max1 = num2.ToString
+                        End If
+                        shetook = max1.ToString
+                    Next
+                Next
+
+                shetoow = ""
+                shetodd = ""
+                Dim num7 As Integer = 0
+                ' One pass builds the digit sum and both patterns. A digit below 5 counts as 小 and
+                ' an even digit as 双, so "0379" gives sum 19, 小小大大 and 双单单单.
+                For j = 0 To sshe.Length - 1
+                    Dim num6 As Integer = Val(sshe.Chars(j))
+                    num7 += num6
+                    If num6 < 5 Then
+                        shetodd += "小"
+                    Else
+                        shetodd += "大"
+                    End If
+                    If num6 Mod 2 = 0 Then
+                        shetoow += "双"
+                    Else
+                        shetoow += "单"
+                    End If
+                Next
+                sheto10 = num7.ToString
+                ' Sum tail is the last character of the sum, e.g. 19 gives "9". sheto10 keeps the
+                ' full sum for the 和值 panels.
+                shetoxs = Microsoft.VisualBasic.Right(sheto10, 1)
+            Catch ex As Exception
+
+            End Try
+            ' A candidate is listed only if it passes every panel; a failed panel jumps to
+            ' NextNumber, which skips both the append and the count.
+            For Each ssin As SSinfo In quequelist
+                Dim isok As Boolean = True
+                '球号态
+                If ssin.value = Nothing Then
+                Else
+                    Dim strvalue() As String = Split(ssin.value, " ")
+                    Select Case ssin.name.ToLower
+
+                        Case "pldan"
+                            ' In keep mode (留) the candidate survives only if at least one ticked
+                            ' value matches. In drop mode any single match removes it.
+                            If ssin.isliu = True Then
+                                ' Matches a ticked digit anywhere in the number, not at a fixed
+                                ' position.
+                                For Each onstr In strvalue
+                                    If sshe.IndexOf(onstr) > -1 Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If sshe.IndexOf(onstr) > -1 Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "pl1"
+                            If ssin.isliu = True Then
+                                For Each onstr In strvalue
+                                    If sshe.Substring(0, 1) = onstr Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If sshe.Substring(0, 1) = onstr Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "pl2"
+                            If ssin.isliu = True Then
+                                For Each onstr In strvalue
+                                    If sshe.Substring(1, 1) = onstr Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If sshe.Substring(1, 1) = onstr Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "pl3"
+                            If ssin.isliu = True Then
+                                For Each onstr In strvalue
+                                    If sshe.Substring(2, 1) = onstr Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If sshe.Substring(2, 1) = onstr Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "pl4"
+                            If ssin.isliu = True Then
+                                For Each onstr In strvalue
+                                    If sshe.Substring(3, 1) = onstr Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If sshe.Substring(3, 1) = onstr Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "pl5"
+                            ' Fifth-digit and 5-star panels are ignored in 4-star mode even if
+                            ' values are ticked there. The 4-star panels are likewise ignored in
+                            ' 5-star mode.
+                            If ischecked5 Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        If sshe.Substring(4, 1) = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If sshe.Substring(4, 1) = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+                            End If
+                        Case "plkd"
+                            If ssin.isliu = True Then
+                                For Each onstr In strvalue
+                                    ' The span is a single digit (0–9), so this substring test
+                                    ' behaves as an exact match for single-digit values.
+                                    If shetook.IndexOf(onstr) > -1 Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If shetook.IndexOf(onstr) > -1 Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "plhe"
+                            If ssin.isliu = True Then
+                                For Each onstr In strvalue
+                                    If shetoxs = onstr Then isok = False : Exit For
+                                Next
+                                If isok Then GoTo NextNumber
+                            Else
+                                For Each onstr In strvalue
+                                    If shetoxs = onstr Then GoTo NextNumber
+                                Next
+                            End If
+                        Case "plhezhi4"
+                            If ischecked5 = False Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        If sheto10 = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If sheto10 = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+                            End If
+                        Case "plhezhi5"
+                            If ischecked5 Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        If sheto10 = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If sheto10 = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+                            End If
+                        Case "pldx4"
+                            If ischecked5 = False Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        ' The whole pattern must equal the checkbox text, so
+                                        ' pattern checkboxes need one character per digit, e.g.
+                                        ' four characters in 4-star mode.
+                                        If shetodd = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If shetodd = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+                            End If
+                        Case "pldx5"
+                            If ischecked5 Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        If shetodd = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If shetodd = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+                            End If
+                        Case "plds4"
+                            If ischecked5 = False Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        If shetoow = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If shetoow = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+                            End If
+                        Case "plds5"
+                            If ischecked5 Then
+                                If ssin.isliu = True Then
+                                    For Each onstr In strvalue
+                                        If shetoow = onstr Then isok = False : Exit For
+                                    Next
+                                    If isok Then GoTo NextNumber
+                                Else
+                                    For Each onstr In strvalue
+                                        If shetoow = onstr Then GoTo NextNumber
+                                    Next
+                                End If
+
+                            End If
+
+                    End Select
+                End If
+            Next
+            ' Output is space-separated numbers, and num counts them for the label.
+            sb.Append(sshe)
+            sb.Append(" ")
+            num += 1
+NextNumber:
+        Next
+        lblnum.Text = "共 " & num & " 注"
+        RichTextBox1.Text = sb.ToString()
+
+        '---------------------------------------------------------------
+    End Sub
+
+    ''' <summary>
+    ''' Reads the panel's keep/drop mode and its ticked texts, joined by single spaces;
+    ''' Button1_Click later splits them on " ". A checkbox text containing a space would therefore
+    ''' split into two values. Always returns True.
+    ''' </summary>
+    Public Function GetPLstate(ByVal pl As panelex, ByRef IsLiu As Boolean, ByRef CheckedValue As String) As Boolean
+        Dim str As String = ""
+        For Each ogj As Control In pl.Controls
+            If TypeOf ogj Is RadioButton Then
+                ' IsLiu follows the radio button captioned 留. If the panel has no such radio,
+                ' IsLiu is left unchanged.
+                If ogj.Text = "留" Then
+                    If DirectCast(ogj, RadioButton).Checked = True Then
+                        IsLiu = True
+                    Else
+                        IsLiu = False
+                    End If
+
+                End If
+            ElseIf TypeOf ogj Is CheckBox Then
+                If DirectCast(ogj, CheckBox).Checked = True Then
+                    str += ogj.Text & " "
+                End If
+            End If
+        Next
+        CheckedValue = str.Trim
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Only changes visibility. The filter loop checks the mode separately, so hidden panels keep
+    ''' their ticks but are not applied.
+    ''' </summary>
+    Private Sub tsbstar4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        pl5.Visible = cbxstar5.Checked
+
+        plhezhi4.Visible = cbxstar4.Checked
+        plhezhi5.Visible = cbxstar5.Checked
+        plds4.Visible = cbxstar4.Checked
+        pldx4.Visible = cbxstar4.Checked
+        plds5.Visible = cbxstar5.Checked
+        pldx5.Visible = cbxstar5.Checked
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' SetText throws on an empty string or a busy clipboard; the error is swallowed, so
+            ' the copy silently does nothing.
+            My.Computer.Clipboard.SetText(RichTextBox1.Text)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Only the list is cleared; lblnum keeps showing the last count.
+        Me.RichTextBox1.Clear()
+    End Sub
+
+End Class
