@@ -47,8 +47,8 @@ Partial Class Form1
         Me.btnCopy = New System.Windows.Forms.Button()
         Me.btnSave = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.ibtClose = New 大底交集工具.ImgButton()
-        Me.ibgMin = New 大底交集工具.ImgButton()
+        Me.ibtClose = New QF_Controls.MyButton()
+        Me.ibgMin = New QF_Controls.MyButton()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.cms2.SuspendLayout()
@@ -387,7 +387,7 @@ Partial Class Form1
     Friend WithEvents btnCopy As System.Windows.Forms.Button
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents ibgMin As 大底交集工具.ImgButton
-    Friend WithEvents ibtClose As 大底交集工具.ImgButton
+    Friend WithEvents ibgMin As QF_Controls.MyButton
+    Friend WithEvents ibtClose As QF_Controls.MyButton
 
 End Class

@@ -10,6 +10,12 @@ Public Class Form1
         AddHandler Me.Load, AddressOf Form1_Load
     End Sub
 
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs)
+        ' The title strip that drags the window: the form's width by the 28 pixels above WebBrowser1.
+        head = New Rectangle(0, 0, Me.Width, 28)
+        WebBrowser1.Navigate(System.Configuration.ConfigurationManager.AppSettings("BannerUrl"))
+    End Sub
+
     ''' <summary>
     ''' Splits the text into runs of characters that IsNumeric accepts, so any other character
     ''' separates numbers. Keys stay strings, so "1" and "01" are different keys, and "01 2,10 2"

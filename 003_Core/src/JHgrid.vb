@@ -29,6 +29,36 @@ Public Class JHgrid
     Dim scrollLenght As Single
     Dim waittime As Integer
 
+    Public Sub New()
+        btnList = New List(Of jhButton)
+        InitializeComponent()
+        AddHandler Me.MouseDown, AddressOf me_MouseDown
+        AddHandler Me.MouseMove, AddressOf me_MouseMove
+        AddHandler Me.Paint, AddressOf me_Paint
+        AddHandler Me.SizeChanged, AddressOf me_SizeChanged
+        AddHandler Me.MouseWheel, AddressOf me_MouseWheel
+        AddHandler Me.MouseUp, AddressOf JhGrid_MouseUp
+        AddHandler Me.MouseLeave, AddressOf JHgrid_MouseLeave
+        AddHandler Me.Load, AddressOf Form1_Load
+    End Sub
+
+    ''' <summary>
+    ''' Lays out rows, content height, the thumb height in proportion Height/Length and the scroll
+    ''' bar on the right edge, ScrollWidth wide.
+    ''' </summary>
+    Private Sub Init()
+        If TSize.Width > 0 AndAlso Me.Width >= TSize.Width Then
+            cols = Me.Width \ TSize.Width
+            rows = Math.Ceiling(btnList.Count / cols)
+        End If
+        Length = rows * TSize.Height
+        If Length <= Me.Height Then scrollValue = 0
+        scrollLenght = IIf(Length > Me.Height, Me.Height * Me.Height / Math.Max(Length, 1), Me.Height)
+        ScrollRectAll = New Rectangle(Me.Width - _ScorllWidth, 0, _ScorllWidth, Me.Height)
+        CaleFromScroll()
+        Invalidate()
+    End Sub
+
     '----Proerty-------------------------
     Public Property CheckGrid() As jhButton
         Get

@@ -47,6 +47,7 @@ Partial Class MoNi
         Me.btnClear = New QF_Controls.MyButton
         Me.btnDel = New QF_Controls.MyButton
         Me.btnAdd = New QF_Controls.MyButton
+        Me.btnSelectNum = New QF_Controls.MyButton
         Me.Label3 = New System.Windows.Forms.Label
         Me.tbContent = New Core.MyTabcontrol
         Me.MyTabcontrol2 = New Core.MyTabcontrol
@@ -115,6 +116,7 @@ Partial Class MoNi
         Me.Panel2.Controls.Add(Me.btnClear)
         Me.Panel2.Controls.Add(Me.btnDel)
         Me.Panel2.Controls.Add(Me.btnAdd)
+        Me.Panel2.Controls.Add(Me.btnSelectNum)
         Me.Panel2.Controls.Add(Me.Label3)
         Me.Panel2.ForeColor = System.Drawing.Color.Black
         Me.Panel2.Location = New System.Drawing.Point(3, 83)
@@ -244,6 +246,20 @@ Partial Class MoNi
         Me.btnAdd.TabIndex = 7
         Me.btnAdd.Text = "添加"
         '
+        'btnSelectNum
+        '
+        Me.btnSelectNum.BackColor = System.Drawing.Color.Transparent
+        Me.btnSelectNum.ForeColor = System.Drawing.Color.Red
+        Me.btnSelectNum.img_Default = My.Resources.Resources.btn_n
+        Me.btnSelectNum.img_MouseDown = My.Resources.Resources.btn_n
+        Me.btnSelectNum.img_MouseMove = My.Resources.Resources.btn_n
+        Me.btnSelectNum.img_NoEnable = My.Resources.Resources.btn_n
+        Me.btnSelectNum.Location = New System.Drawing.Point(601, 97)
+        Me.btnSelectNum.Name = "btnSelectNum"
+        Me.btnSelectNum.Size = New System.Drawing.Size(80, 25)
+        Me.btnSelectNum.TabIndex = 15
+        Me.btnSelectNum.Text = "投注"
+        '
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
@@ -368,6 +384,7 @@ Partial Class MoNi
     Friend WithEvents btnClear As QF_Controls.MyButton
     Friend WithEvents btnDel As QF_Controls.MyButton
     Friend WithEvents btnAdd As QF_Controls.MyButton
+    Friend WithEvents btnSelectNum As QF_Controls.MyButton
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents nudBei As System.Windows.Forms.NumericUpDown
     Friend WithEvents lbltotalPoints As System.Windows.Forms.Label

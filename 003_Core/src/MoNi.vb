@@ -624,15 +624,15 @@ Public Class MoNi
     ''' 将数据提交给BLL层,点击投注按钮时.
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub btnSelectNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSelectNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectNum.Click
         Dim ls As New List(Of CurrBettingInfo)
         For Each lvitem As ListViewItem In Me.lv.Items
             Dim cbi As CurrBettingInfo = Nothing
-            cbi.btp = CType([Enum].Parse(GetType(BettingType), lvitem.Text), BettingType)
+            cbi.btp = CType([Enum].Parse(GetType(BettingType), "CQ" & lvitem.Text), BettingType)
             cbi.Content = lvitem.SubItems(1).Text
             ' Val reads only the leading digits, so "2注" gives 2.
             cbi.num = Val(lvitem.SubItems(2).Text)
-            cbi.points = Val(lvitem.SubItems(3).Text)
+            cbi.points = Val(lvitem.SubItems(4).Text)
             cbi.bei = Convert.ToInt32(Me.nudBei.Value)
             If cbi.points > 0 Then
                 ls.Add(cbi)

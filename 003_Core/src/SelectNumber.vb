@@ -21,6 +21,32 @@ Public Class SelectNumber
     Private MouseP As Point, rect() As Rectangle
     Private _index As Integer
 
+    Public Sub New()
+        ' OnSizeChanged runs InitRect inside InitializeComponent, so the sizes are set first.
+        CheckValue = New Boolean(9) {}
+        _uncheckbackcolor = New Color() {Color.White, Color.WhiteSmoke, Color.Gainsboro, Color.WhiteSmoke, Color.White}
+        _checkbackColor = New Color() {Color.Gold, Color.Orange, Color.DarkOrange, Color.Orange, Color.Gold}
+        _uncheckforecolor = Color.Black
+        _checkforecolor = Color.White
+        _btnSize = New Size(30, 30)
+        _Radius = 5
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Lays the 18 slots in one row, ButtonSize each and 3 pixels apart; slot 11 is a 10-pixel gap.
+    ''' </summary>
+    Private Sub InitRect()
+        ReDim rect(17)
+        Dim x As Integer = 2
+        Dim y As Integer = Math.Max(0, (Height - _btnSize.Height) \ 2)
+        For i As Integer = 0 To 17
+            Dim w As Integer = IIf(i = 11, 10, _btnSize.Width)
+            rect(i) = New Rectangle(x, y, w, _btnSize.Height)
+            x += w + 3
+        Next
+    End Sub
+
     Public Property HeadText() As String
         Get
             Return _headtext

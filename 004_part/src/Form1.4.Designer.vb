@@ -419,6 +419,7 @@ Partial Class Form1
         Me.cbxds5san.Text = "删"
         Me.cbxds5san.UseVisualStyleBackColor = True
         'RichTextBox1
+        Me.RichTextBox1.ContextMenuStrip = Me.cms2
         Me.RichTextBox1.Location = New System.Drawing.Point(4, 522)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(871, 163)

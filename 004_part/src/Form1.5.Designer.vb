@@ -7,8 +7,8 @@ Partial Class Form1
     Friend WithEvents tsmiCut As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmIpaste As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmIselectAll As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ibgMin As 神圣四星五星缩水工具.ImgButton
-    Friend WithEvents ibtClose As 神圣四星五星缩水工具.ImgButton
+    Friend WithEvents ibgMin As QF_Controls.MyButton
+    Friend WithEvents ibtClose As QF_Controls.MyButton
 
     Friend WithEvents plDan As 神圣四星五星缩水工具.panelex
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel

@@ -367,8 +367,8 @@ Partial Public Class Form1
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.cbxstar5 = New System.Windows.Forms.RadioButton
         Me.Label15 = New System.Windows.Forms.Label
-        Me.ibtClose = New 神圣四星五星缩水工具.ImgButton
-        Me.ibgMin = New 神圣四星五星缩水工具.ImgButton
+        Me.ibtClose = New QF_Controls.MyButton
+        Me.ibgMin = New QF_Controls.MyButton
         Me.cms2.SuspendLayout()
         Me.FlowLayoutPanel1.SuspendLayout()
         Me.plDan.SuspendLayout()

@@ -18,6 +18,10 @@ Partial Public Class Form1
     ''' Filter settings for one panel: its control name, keep (True) or drop mode, and the ticked
     ''' values separated by spaces.
     ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Public Structure SSinfo
         Public name As String
         Public isliu As Boolean
@@ -25,7 +29,7 @@ Partial Public Class Form1
     End Structure
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Ticked texts become filter values, so each checkbox text must be unique within its
         ' panel. A duplicate shows the panel and checkbox names and aborts the run.
         For Each ogj As Control In FlowLayoutPanel1.Controls
@@ -395,7 +399,7 @@ NextNumber:
     ''' Only changes visibility. The filter loop checks the mode separately, so hidden panels keep
     ''' their ticks but are not applied.
     ''' </summary>
-    Private Sub tsbstar4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbstar4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxstar4.CheckedChanged, cbxstar5.CheckedChanged
         pl5.Visible = cbxstar5.Checked
 
         plhezhi4.Visible = cbxstar4.Checked
@@ -407,7 +411,7 @@ NextNumber:
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Try
             ' SetText throws on an empty string or a busy clipboard; the error is swallowed, so
             ' the copy silently does nothing.
@@ -417,9 +421,60 @@ NextNumber:
         End Try
     End Sub
 
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' Only the list is cleared; lblnum keeps showing the last count.
         Me.RichTextBox1.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' 全 ticks every check box of the button's own panel.
+    ''' </summary>
+    Private Sub btnAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDanAll.Click, btn1all.Click, btn2all.Click, Button7.Click, Button9.Click, Button11.Click, Button13.Click, Button15.Click, Button17.Click, Button19.Click, Button21.Click, Button23.Click, Button25.Click, Button27.Click
+        SetPanelChecks(sender, True)
+    End Sub
+
+    ''' <summary>
+    ''' 清 unticks every check box of the button's own panel.
+    ''' </summary>
+    Private Sub btnQing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDanQin.Click, btn1qing.Click, Button6.Click, Button8.Click, Button10.Click, Button12.Click, Button14.Click, Button16.Click, Button18.Click, Button20.Click, Button22.Click, Button24.Click, Button26.Click, Button28.Click
+        SetPanelChecks(sender, False)
+    End Sub
+
+    Private Sub SetPanelChecks(ByVal sender As Object, ByVal value As Boolean)
+        For Each ogj As Control In DirectCast(sender, Control).Parent.Controls
+            If TypeOf ogj Is CheckBox Then DirectCast(ogj, CheckBox).Checked = value
+        Next
+    End Sub
+
+    Private Sub tsmiCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiCut.Click
+        Dim cmsCtr As RichTextBox = Me.cms2.SourceControl
+        If Not cmsCtr.SelectedText = "" Then
+            cmsCtr.Cut()
+        End If
+    End Sub
+    Private Sub tsmIcopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmIcopy.Click
+        Dim cmsCtr As RichTextBox = Me.cms2.SourceControl
+        If Not cmsCtr.SelectedText = "" Then
+            cmsCtr.Copy()
+        End If
+    End Sub
+    Private Sub tsmIpaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmIpaste.Click
+        Dim cmsCtr As RichTextBox = Me.cms2.SourceControl
+        If My.Computer.Clipboard.ContainsText Then
+            cmsCtr.Paste()
+        End If
+    End Sub
+    Private Sub tsmIselectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmIselectAll.Click
+        Dim cmsCtr As RichTextBox = Me.cms2.SourceControl
+        cmsCtr.SelectAll()
+    End Sub
+
+    Private Sub ibtClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ibtClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ibgMin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ibgMin.Click
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 
 End Class

@@ -45,6 +45,36 @@ Partial Public Class ButtonGrid
     Dim cols As Integer
     Dim rows As Integer
     Dim btnList As List(Of GridBtn)
+
+    Public Sub New()
+        ' InitializeComponent sets Size, and SizeChanged runs Init, so the lists come first.
+        btnList = New List(Of GridBtn)
+        UpBtn = New GridBtn
+        sliderBtn = New GridBtn
+        downBtn = New GridBtn
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Lays out rows, content height and the scroll bar: the up and down buttons ScrollWidth square at
+    ''' the top and bottom of the right edge, the slider between them in proportion Height/Length.
+    ''' </summary>
+    Sub Init()
+        If TSize.Width > 0 AndAlso Me.Width >= TSize.Width Then
+            cols = Me.Width \ TSize.Width
+            rows = Math.Ceiling(btnList.Count / cols)
+        End If
+        Length = rows * TSize.Height
+        If Length <= Me.Height Then scrollValue = 0
+        ScrollRectAll = New Rectangle(Me.Width - _ScorllWidth, 0, _ScorllWidth, Me.Height)
+        UpBtn.Rect = New Rectangle(ScrollRectAll.X, 0, _ScorllWidth, _ScorllWidth)
+        downBtn.Rect = New Rectangle(ScrollRectAll.X, Me.Height - _ScorllWidth, _ScorllWidth, _ScorllWidth)
+        Dim track As Integer = Me.Height - 2 * _ScorllWidth
+        scrollLenght = IIf(Length > Me.Height, Math.Max(_ScorllWidth, track * Me.Height / Math.Max(Length, 1)), track)
+        sliderBtn.Rect = New Rectangle(ScrollRectAll.X, 0, _ScorllWidth, scrollLenght)
+        CaleFromScrollValue()
+        Invalidate()
+    End Sub
     Property CheckGrid() As GridBtn
         Get
             For Each p As GridBtn In btnList
@@ -74,7 +104,7 @@ Partial Public Class ButtonGrid
         Init()
     End Sub
     Sub AddButton(ByVal str As String)
-        Dim btn = New GridBtn
+        Dim btn = New GridBtn With {.Text = str}
         AddButton(btn)
     End Sub
     Public Sub RemoveButton(ByVal btn As GridBtn)

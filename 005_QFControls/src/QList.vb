@@ -1,0 +1,4 @@
+Public Class QList
+    Public Class ListItem
+    End Class
+End Class
