@@ -1,0 +1,2 @@
+' WinForms controls are driven from one thread at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
