@@ -64,4 +64,33 @@ Public Module UI
         ctl.DrawToBitmap(b, New Rectangle(0, 0, ctl.Width, ctl.Height))
         Return b
     End Function
+
+    ''' <summary>
+    ''' Starts a program as a person would and tells whether it is still up after some seconds.
+    ''' </summary>
+    Public Function StaysUp(ByVal program As Assembly) As Boolean
+        ' CodeBase, not Location: the runner may have shadow-copied the program away from its libraries.
+        Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & New Uri(program.CodeBase).LocalPath & """") With {.UseShellExecute = False})
+        Dim exited As Boolean = p.WaitForExit(8000)
+        If Not exited Then p.Kill()
+        Return Not exited
+    End Function
+
+    ''' <summary>
+    ''' A right-click: the window system sends the control WM_CONTEXTMENU with the screen point.
+    ''' </summary>
+    Public Sub RightClick(ByVal ctl As Control)
+        Dim p As Point = ctl.PointToScreen(New Point(5, 5))
+        Dim m As Message = Message.Create(ctl.Handle, &H7B, ctl.Handle, New IntPtr((p.Y << 16) Or p.X))
+        Dim args As Object() = {m}
+        GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, args)
+    End Sub
+
+    ''' <summary>
+    ''' The window state the form last asked for. Under Xvfb no window manager carries out a
+    ''' minimise, so WindowState reads back Normal; Mono keeps the request in window_state.
+    ''' </summary>
+    Public Function AskedWindowState(ByVal f As Form) As FormWindowState
+        Return GetType(Form).GetField("window_state", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+    End Function
 End Module
