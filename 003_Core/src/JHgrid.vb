@@ -53,7 +53,7 @@ Public Class JHgrid
         End If
         Length = rows * TSize.Height
         If Length <= Me.Height Then scrollValue = 0
-        scrollLenght = IIf(Length > Me.Height, Me.Height * Me.Height / Math.Max(Length, 1), Me.Height)
+        scrollLenght = If(Length > Me.Height, Me.Height * Me.Height / Length, Me.Height)
         ScrollRectAll = New Rectangle(Me.Width - _ScorllWidth, 0, _ScorllWidth, Me.Height)
         CaleFromScroll()
         Invalidate()

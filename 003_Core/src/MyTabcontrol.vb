@@ -84,7 +84,7 @@ Public Class MyTabcontrol
                 img = Img_MouseMove
             End If
             If img IsNot Nothing Then e.Graphics.DrawImage(img, r)
-            TextRenderer.DrawText(e.Graphics, Tabs(i).Text, Font, r, IIf(i = _selectTabIndex, CheckedColor, ForeColor), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(e.Graphics, Tabs(i).Text, Font, r, If(i = _selectTabIndex, CheckedColor, ForeColor), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         Next
     End Sub
 

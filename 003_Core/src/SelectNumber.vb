@@ -41,7 +41,7 @@ Public Class SelectNumber
         Dim x As Integer = 2
         Dim y As Integer = Math.Max(0, (Height - _btnSize.Height) \ 2)
         For i As Integer = 0 To 17
-            Dim w As Integer = IIf(i = 11, 10, _btnSize.Width)
+            Dim w As Integer = If(i = 11, 10, _btnSize.Width)
             rect(i) = New Rectangle(x, y, w, _btnSize.Height)
             x += w + 3
         Next

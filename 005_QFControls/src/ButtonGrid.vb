@@ -70,7 +70,7 @@ Partial Public Class ButtonGrid
         UpBtn.Rect = New Rectangle(ScrollRectAll.X, 0, _ScorllWidth, _ScorllWidth)
         downBtn.Rect = New Rectangle(ScrollRectAll.X, Me.Height - _ScorllWidth, _ScorllWidth, _ScorllWidth)
         Dim track As Integer = Me.Height - 2 * _ScorllWidth
-        scrollLenght = IIf(Length > Me.Height, Math.Max(_ScorllWidth, track * Me.Height / Math.Max(Length, 1)), track)
+        scrollLenght = If(Length > Me.Height, Math.Max(_ScorllWidth, track * Me.Height / Length), track)
         sliderBtn.Rect = New Rectangle(ScrollRectAll.X, 0, _ScorllWidth, scrollLenght)
         CaleFromScrollValue()
         Invalidate()

@@ -35,7 +35,7 @@ Public Class MyButton
 
     Protected Overrides Sub OnMouseUp(ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.OnMouseUp(e)
-        SetState(IIf(ClientRectangle.Contains(e.Location), ButtonState.MouseMove, ButtonState.Normal))
+        SetState(If(ClientRectangle.Contains(e.Location), ButtonState.MouseMove, ButtonState.Normal))
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
