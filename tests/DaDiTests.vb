@@ -75,10 +75,7 @@ Public Class DaDiFormTests
 
     <Fact>
     Public Sub MinimiseAndClose()
-        form.ibgMin.PerformClick()
-        Assert.Equal(FormWindowState.Minimized, AskedWindowState(form))
-        form.ibtClose.PerformClick()
-        Assert.True(form.IsDisposed)
+        MinimiseThenClose(form, form.ibgMin, form.ibtClose)
     End Sub
 
     <Fact>

@@ -123,10 +123,7 @@ Public Class ShuiFormTests
 
     <Fact>
     Public Sub MinimiseAndClose()
-        form.ibgMin.PerformClick()
-        Assert.Equal(FormWindowState.Minimized, AskedWindowState(form))
-        form.ibtClose.PerformClick()
-        Assert.True(form.IsDisposed)
+        MinimiseThenClose(form, form.ibgMin, form.ibtClose)
     End Sub
 
     <Fact>

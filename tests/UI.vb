@@ -93,4 +93,14 @@ Public Module UI
     Public Function AskedWindowState(ByVal f As Form) As FormWindowState
         Return GetType(Form).GetField("window_state", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
     End Function
+
+    ''' <summary>
+    ''' A program window's minimise and close image buttons.
+    ''' </summary>
+    Public Sub MinimiseThenClose(ByVal f As Form, ByVal minimise As Button, ByVal close As Button)
+        minimise.PerformClick()
+        Assert.Equal(FormWindowState.Minimized, AskedWindowState(f))
+        close.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
 End Module

@@ -48,10 +48,6 @@ Public Class MyTabcontrol
         End Set
     End Property
 
-    Public Sub New()
-        DoubleBuffered = True
-    End Sub
-
     Private Function HeaderRect(ByVal index As Integer) As Rectangle
         Dim x As Integer = 0
         For i As Integer = 0 To index - 1
