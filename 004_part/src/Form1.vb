@@ -14,14 +14,14 @@ Partial Public Class Form1
     Friend WithEvents cbxstar4 As System.Windows.Forms.RadioButton
     Friend WithEvents cbxstar5 As System.Windows.Forms.RadioButton
 
-    ''' <summary>
-    ''' Filter settings for one panel: its control name, keep (True) or drop mode, and the ticked
-    ''' values separated by spaces.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Filter settings for one panel: its control name, keep (True) or drop mode, and the ticked
+    ''' values separated by spaces.
+    ''' </summary>
     Public Structure SSinfo
         Public name As String
         Public isliu As Boolean

@@ -67,6 +67,7 @@ Public Class Form1
 
         Dim face As New myFace.MyQQface With {.Location = New Point(0, moni.Height + 3)}
         AddHandler face.MyClickFace, Sub(e) Console.WriteLine("MyQQface.MyClickFace: " & e.FaceStr)
+        AddHandler face.MyHide, Sub() Console.WriteLine("MyQQface.MyHide")
 
         Controls.AddRange(New Control() {moni, jh, grid, kj, lbl, btn, face})
     End Sub
