@@ -9,10 +9,6 @@ Public Class MyButton
     Public Property img_MouseDown As Bitmap
     Public Property img_NoEnable As Bitmap
 
-    Public Sub New()
-        SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-    End Sub
-
     Private Sub SetState(ByVal state As ButtonState)
         _state = state
         Invalidate()
