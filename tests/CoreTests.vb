@@ -93,6 +93,20 @@ Public Class MoNiTests
     End Sub
 
     <Fact>
+    Public Sub TypedBetsKeepTheirSeparatorsAndANewPlayStartsUncounted()
+        Play(1, 1)
+        Dim box As TextBox = moni.flp.Controls("txtnumber")
+        For Each key As String In {"12", " ", "34", ",", "56"}
+            box.SelectedText = key
+        Next
+        Assert.Equal("12 34 56", box.Text)
+        Assert.Equal("您选择了3注", moni.lbltip2.Text)
+        Play(1, 0)
+        Assert.Equal("", moni.lbltip2.Text)
+        Assert.False(moni.btnAdd.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub AddContentWritesEachPlaysNumber()
         moni.AddContent("后一", "12")
         moni.AddContent("前一", "3")
@@ -199,12 +213,25 @@ Public Class JHgridTests
         ClickAt(grid, 60, 30)
         Assert.Same(grid.Items(5), grid.CheckGrid)
         Assert.Equal(1, grid.Items.Where(Function(b) b.Checked).Count())
-        Assert.Equal(5, checks.Last())
+        Assert.Equal(New Integer() {5}, checks.ToArray())
         Assert.Equal(New Integer() {5}, clicks.ToArray())
         For i As Integer = 1 To 25
             Raise(grid, "OnMouseWheel", Mouse(5, 5, -120))
         Next
         Assert.Equal(36, grid.GetButtonFromPoint(New Point(5, 95)))
+    End Sub
+
+    <Fact>
+    Public Sub TilesAddedWhileNarrowAreLaidOutAndDrawnOnceWider()
+        Dim grid As New JHgrid With {.Size = New Size(40, 100), .GridFirstColor = Color.Red, .GridEndColor = Color.Red}
+        grid.ButtonSize = New Size(50, 25)
+        For i As Integer = 0 To 2
+            grid.AddButton("t" & i)
+        Next
+        Snapshot(grid)
+        grid.Size = New Size(200, 100)
+        Assert.Equal(2, grid.GetButtonFromPoint(New Point(110, 5)))
+        Assert.Equal(Color.Red.ToArgb(), Snapshot(grid).GetPixel(105, 21).ToArgb())
     End Sub
 End Class
 
@@ -230,6 +257,25 @@ Public Class LabelExTests
         Assert.True(shot.GetPixel(10, 1).R > 200 AndAlso shot.GetPixel(10, 98).B > 200)
         lbl.BackImg = Solid(Color.Lime)
         Assert.Equal(Color.Lime.ToArgb(), Snapshot(lbl).GetPixel(10, 50).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub APartialRepaintDrawsItsPartOfTheWholeBackground()
+        Dim lbl As New LabelEx With {.AutoSize = False, .Size = New Size(100, 100), .Backcolor1 = Color.Red, .Backcolor2 = Color.Blue}
+        Dim paintPart = Function(clip As Rectangle) As Color
+                            Using b As New Bitmap(100, 100), g As Graphics = Graphics.FromImage(b)
+                                Raise(lbl, "OnPaintBackground", New PaintEventArgs(g, clip))
+                                Return b.GetPixel(clip.X + 10, clip.Y + 2)
+                            End Using
+                        End Function
+        Dim middle As Color = paintPart(New Rectangle(0, 50, 100, 50))
+        Assert.True(middle.R < 160 AndAlso middle.B > 100)
+        Dim halves As Bitmap = Solid(Color.Red, 100, 100)
+        Using g As Graphics = Graphics.FromImage(halves)
+            g.FillRectangle(Brushes.Lime, 50, 0, 50, 100)
+        End Using
+        lbl.BackImg = halves
+        Assert.Equal(Color.Lime.ToArgb(), paintPart(New Rectangle(60, 0, 40, 100)).ToArgb())
     End Sub
 End Class
 

@@ -56,6 +56,12 @@ Public Class ImgCollection
     Protected Overrides Sub OnInsert(ByVal index As Integer, ByVal value As Object)
     End Sub
     Protected Overrides Sub OnRemove(ByVal index As Integer, ByVal value As Object)
+        ' RemoveAt and Remove both come here, so the key goes with the image.
+        Dim key As String = CType(value, ImageInfo).Key
+        If key IsNot Nothing Then tb.Remove(key)
+    End Sub
+    Protected Overrides Sub OnClear()
+        tb.Clear()
     End Sub
     Protected Overrides Sub OnSet(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
     End Sub

@@ -89,8 +89,8 @@ Public Class JHgrid
     Sub AddButton(ByVal btn As jhButton)
         btnList.Add(btn)
         ' With Width 425 and tile width 100 there are 4 columns. 9 tiles then need Ceiling(2.25) =
-        ' 3 rows.
-        If Me.Width > 0 And TSize.Width > 0 Then
+        ' 3 rows. A control narrower than one tile has no column yet and keeps its layout.
+        If Me.Width >= TSize.Width And TSize.Width > 0 Then
             Me.cols = Me.Width \ TSize.Width
             Me.rows = Math.Ceiling(btnList.Count / Me.cols)
             Init()
@@ -105,6 +105,7 @@ Public Class JHgrid
 
     Sub RemoveButton(ByVal btn As jhButton)
         Me.btnList.Remove(btn)
+        Init()
     End Sub
 
     Function GetButtonFromPoint(ByVal pt As Point) As Integer
@@ -114,7 +115,7 @@ Public Class JHgrid
             Dim rowIndex As Integer = (-StartP.Y + pt.Y) \ TSize.Height
             Dim cols As Integer = Me.Width \ TSize.Width
             ' Points right of the last whole column hit no tile and return -1.
-            If pt.X <= (cols) * TSize.Width And (pt.Y + StartP.Y) <= ((rowIndex + 1) * TSize.Height) Then
+            If pt.X < (cols) * TSize.Width And (pt.Y + StartP.Y) <= ((rowIndex + 1) * TSize.Height) Then
                 Dim index As Integer = rowIndex * cols + pt.X \ TSize.Width
 
                 If index < btnList.Count And index > -1 Then
@@ -326,8 +327,9 @@ Public Class JHgrid
 
         Dim p As Point = StartP
         Try
-            ' The back buffer is created once at the first size and then reused. Each paint clears
-            ' it and blits it whole.
+            ' The back buffer is made at the control's size and made again when the size changes.
+            ' Each paint clears it and blits it whole.
+            If Timg IsNot Nothing AndAlso Timg.Size <> Me.Size Then Timg.Dispose() : Timg = Nothing
             If Timg Is Nothing Then Timg = New Bitmap(Me.Width, Me.Height)
             g = Graphics.FromImage(Timg)
             g.Clear(Me.BackColor)
@@ -382,6 +384,7 @@ Public Class JHgrid
                         g.DrawString(btn.Text2, Me.Font, foreSb, Send)
 
                     End Using
+                    rTextFont.Dispose()
 
                     p.Offset(TSize.Width, 0)
                     ' Wraps to the next row when the remaining width can't fit a whole tile,
@@ -395,16 +398,22 @@ Public Class JHgrid
 
             ' The scrollbar is drawn only while content overflows and the bar is shown.
             If Length > Me.Height And DisplayScroll Then
-                g.FillRectangle(New SolidBrush(ScrollColor), ScrollRectAll)
-                g.FillRectangle(New SolidBrush(ScrollButtonColor), ScrollRectBotton)
+                Using sb As New SolidBrush(ScrollColor), bb As New SolidBrush(ScrollButtonColor)
+                    g.FillRectangle(sb, ScrollRectAll)
+                    g.FillRectangle(bb, ScrollRectBotton)
+                End Using
             End If
 
 
             If _BorderStyle Then
-                g.DrawRectangle(New Pen(Me.ForeColor), New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+                Using borderPen As New Pen(Me.ForeColor)
+                    g.DrawRectangle(borderPen, New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+                End Using
             End If
 
         Catch ex As Exception
+        Finally
+            If g IsNot Nothing Then g.Dispose()
         End Try
     End Sub
 
@@ -451,24 +460,24 @@ Public Class JHgrid
     Private Sub JhGrid_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ' The order matters. A thumb drag ends first, then a press on the track pages, then a
         ' press and release within 3 px counts as a click, and only then is a flick measured.
-        If DisplayScroll AndAlso ClickScrollBotton Then
+        If ClickScrollBotton Then
             ClickScrollBotton = False
         ElseIf Length > Me.Height AndAlso Me.ScrollRectAll.Contains(Me.ClickP) Then
             If ClickP.Y < Me.ScrollRectBotton.Y Then
-                ' Pages by one control height converted to percent. With Height 200, Length 1000
-                ' and thumb 40, that is about 20.8.
-                scrollValue = Math.Min(Math.Max(Me.tmpScrollValue - ((Me.Height * 100) / (Length - Me.scrollLenght)), 0), 100.1)
+                ' Pages by one control height converted to percent of the scrollable distance.
+                ' With Height 200 and Length 1000, that is 25.
+                scrollValue = Math.Min(Math.Max(Me.tmpScrollValue - ((Me.Height * 100) / (Length - Me.Height)), 0), 100)
             ElseIf ClickP.Y > Me.ScrollRectBotton.Bottom Then
-                scrollValue = Math.Min(Math.Max(Me.tmpScrollValue + ((Me.Height * 100) / (Length - Me.scrollLenght)), 0), 100.1)
+                scrollValue = Math.Min(Math.Max(Me.tmpScrollValue + ((Me.Height * 100) / (Length - Me.Height)), 0), 100)
             End If
             Me.CaleFromScroll()
             Me.Invalidate()
         ElseIf Math.Abs(e.X - Me.ClickP.X) < 3 And Math.Abs(e.Y - Me.ClickP.Y) < 3 Then
             Dim index As Integer = Me.GetButtonFromPoint(Me.ClickP)
             If index < btnList.Count And index > -1 Then
+                ' The CheckGrid setter raises CheckedChange.
                 Me.CheckGrid = btnList(index)
                 Me.Invalidate()
-                RaiseEvent CheckedChange(Me, index)
             End If
             ' Index is -1 when the release is not on a tile, and the event is raised anyway.
             RaiseEvent Click(Me, index, e)

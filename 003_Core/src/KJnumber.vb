@@ -99,17 +99,16 @@ Public Class KJnumber
         ' digits.
         If (Not _value = Nothing) Then
             Try
-                ' The first image's size is the reference for centring each backdrop; an empty
-                ' Images collection throws here and no digits are drawn.
+                ' An empty Images collection throws here and no digits are drawn.
                 Dim maxSize As Bitmap = _images.Item(0).Image
                 For i = 0 To _value.Length - 1
                     Dim chr As String = _value(i), Img As Bitmap
                     ' A character is looked up by key first, then as an index; see ImgCollection.
                     Img = _images.Item(chr).Image
                     If Not _numback Is Nothing Then
-                        ' Centres the backdrop on a cell the size of the first image: a 60-pixel
-                        ' backdrop over a 40-pixel image starts 10 pixels left of drawx.
-                        gr.DrawImage(_numback, New Rectangle(drawx - (_numback.Width - maxSize.Width) / 2, StartDrawPoint.Y - (_numback.Height - maxSize.Height) / 2, _numback.Width, _numback.Height), New Rectangle(Point.Empty, _numback.Size), GraphicsUnit.Pixel)
+                        ' Centres the backdrop on the PicSize cell the digit is drawn in: a 60-pixel
+                        ' backdrop over a 40-pixel cell starts 10 pixels left of drawx.
+                        gr.DrawImage(_numback, New Rectangle(drawx - (_numback.Width - PicSize.Width) / 2, StartDrawPoint.Y - (_numback.Height - PicSize.Height) / 2, _numback.Width, _numback.Height), New Rectangle(Point.Empty, _numback.Size), GraphicsUnit.Pixel)
                     End If
                     If Not Img Is Nothing Then
                         ' Every image is scaled to PicSize whatever its own size.

@@ -34,14 +34,13 @@ Public Class LabelEx
         If Not BackImg Is Nothing Then
             Using imgab As New ImageAttributes
                 imgab.SetWrapMode(WrapMode.TileFlipX)
-                ' The whole picture is scaled into the clip rectangle; the mirrored wrap mode
-                ' governs sampling at its edges.
-                pevent.Graphics.DrawImage(BackImg, pevent.ClipRectangle, 0, 0, BackImg.Width, BackImg.Height, GraphicsUnit.Pixel, imgab)
+                ' The whole picture is scaled over the control; the mirrored wrap mode governs
+                ' sampling at its edges.
+                pevent.Graphics.DrawImage(BackImg, Me.ClientRectangle, 0, 0, BackImg.Width, BackImg.Height, GraphicsUnit.Pixel, imgab)
             End Using
         Else
-            ' Colour 1 at the control's top edge, colour 2 one clip-height below; the brush
-            ' repeats beyond that span.
-            Using lg As New LinearGradientBrush(Point.Empty, New Point(0, pevent.ClipRectangle.Height), _backcolor1, _backcolor2)
+            ' Colour 1 at the control's top edge, colour 2 at its bottom edge.
+            Using lg As New LinearGradientBrush(Point.Empty, New Point(0, Me.Height), _backcolor1, _backcolor2)
                 pevent.Graphics.FillRectangle(lg, pevent.ClipRectangle)
             End Using
         End If

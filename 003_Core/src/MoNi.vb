@@ -67,7 +67,14 @@ Public Class MoNi
     ''' <remarks></remarks>
     Private Sub tbContent_SelectedIndexChanged(ByVal index As Integer) Handles tbContent.SelectedIndexChanged
         If Me.tbContent.SelectTabIndex > -1 And Me.tbContent.Tabs.Count > 0 Then
+            ' The old play's pickers and box are disposed, then the new play starts with no count.
+            For Each old As Control In Me.flp.Controls.Cast(Of Control)().ToArray()
+                old.Dispose()
+            Next
             Me.flp.Controls.Clear()
+            Me.lbltip2.Tag = 0
+            Me.lbltip2.Text = ""
+            Me.btnAdd.Enabled = False
 
 
             Dim title As String = Me.tbContent.Tabs(Me.tbContent.SelectTabIndex).Text
@@ -278,11 +285,15 @@ Public Class MoNi
                 End If
 
             End While
-            s = s.Trim
-            Dim s2() As String = Split(s, " ")
+            ' A trailing separator stays in the box, so the next bet can be typed after it, and the
+            ' caret goes back to the end.
+            Dim s2() As String = Split(s.Trim, " ")
             ' The normalisation is stable, so the TextChanged this assignment can raise finds
             ' nothing left to change and goes no deeper.
-            tb.Text = s.Trim
+            If tb.Text <> s Then
+                tb.Text = s
+                tb.SelectionStart = s.Length
+            End If
 
             ' Split on non-blank trimmed text always yields at least one entry. Digits and lengths
             ' are only checked later by CheckYanzheng.

@@ -87,11 +87,13 @@ Public Class SelectNumber
     End Sub
     Protected Overrides Sub OnMouseMove(ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.OnMouseMove(e)
+        Dim oldP As Point = MouseP
         MouseP = e.Location
         For i As Integer = 1 To 17
-            ' Slot 11 is skipped because nothing is drawn there to highlight.
+            ' Slot 11 is skipped because nothing is drawn there to highlight. Leaving a slot
+            ' repaints too, so its highlight goes.
             If i <> 11 Then
-                If rect(i).Contains(MouseP) Then
+                If rect(i).Contains(MouseP) OrElse rect(i).Contains(oldP) Then
                     Invalidate()
                     Exit For
                 End If
@@ -299,6 +301,7 @@ Public Class SelectNumber
                             mImg = My.Resources.btnsmall_n
                         End If
                         g.DrawImage(mImg, r, New Rectangle(0, 0, mImg.Width, mImg.Height), GraphicsUnit.Pixel)
+                        mImg.Dispose()
                         If r.Contains(MouseP) Then
                             ' Alpha 50 of 255 lays a faint white over the hovered button.
                             Using hoverBrush As New SolidBrush(Color.FromArgb(50, 255, 255, 255))
@@ -308,9 +311,13 @@ Public Class SelectNumber
                     Else
                         If i > 0 And i < 11 Then
                             If CheckValue(i - 1) Then
-                                g.DrawImage(My.Resources.qiu_red, r, New Rectangle(0, 0, My.Resources.qiu_red.Width, My.Resources.qiu_red.Height), GraphicsUnit.Pixel)
+                                Using ball As Bitmap = My.Resources.qiu_red
+                                    g.DrawImage(ball, r, New Rectangle(0, 0, ball.Width, ball.Height), GraphicsUnit.Pixel)
+                                End Using
                             Else
-                                g.DrawImage(My.Resources.qiu_yellow, r, New Rectangle(0, 0, My.Resources.qiu_yellow.Width, My.Resources.qiu_yellow.Height), GraphicsUnit.Pixel)
+                                Using ball As Bitmap = My.Resources.qiu_yellow
+                                    g.DrawImage(ball, r, New Rectangle(0, 0, ball.Width, ball.Height), GraphicsUnit.Pixel)
+                                End Using
                             End If
                             If r.Contains(MouseP) Then
                                 Using hoverBrush As New SolidBrush(Color.FromArgb(50, 255, 255, 255))
@@ -364,6 +371,7 @@ Public Class SelectNumber
                     Dim y As Single = r.Y + (r.Height - textSize.Height) / 2 + 1
                     g.DrawString(caption, f, textBrush, x, y)
                 End Using
+                f.Dispose()
             End If
         Next
     End Sub
