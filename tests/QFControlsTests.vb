@@ -76,6 +76,28 @@ Public Class ButtonGridTests
         Assert.Equal(0, grid.GetButtonFromPoint(New Point(5, 5)))
         Assert.Empty(clicks)
     End Sub
+
+    <Fact>
+    Public Sub LayoutFollowsANarrowStartAWiderSizeAndRemoval()
+        Dim narrow As New ButtonGrid With {.Size = New Size(40, 100)}
+        narrow.ButtonSize = New Size(50, 25)
+        narrow.AddButton("n")
+        narrow.Size = New Size(100, 100)
+        Assert.Equal(0, narrow.GetButtonFromPoint(New Point(5, 5)))
+
+        Dim grid As ButtonGrid = MakeGrid(40)
+        grid.ButtonNormalImg = Solid(Color.Red)
+        Snapshot(grid)
+        grid.Size = New Size(300, 100)
+        Assert.Equal(Color.Red.ToArgb(), Snapshot(grid).GetPixel(210, 2).ToArgb())
+        For i As Integer = 1 To 25
+            Raise(grid, "OnMouseWheel", Mouse(5, 5, -120))
+        Next
+        For Each b As GridBtn In grid.Items.Skip(4).ToList()
+            grid.RemoveButton(b)
+        Next
+        Assert.Equal(0, grid.GetButtonFromPoint(New Point(5, 5)))
+    End Sub
 End Class
 
 Public Class MyButtonTests

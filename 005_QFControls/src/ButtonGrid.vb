@@ -97,10 +97,12 @@ Partial Public Class ButtonGrid
 
     Sub AddButton(ByVal btn As GridBtn)
         btnList.Add(btn)
-        ' ButtonSize.Width must be nonzero, or the integer division throws. The control must also
-        ' be at least one button wide for rows to be computable.
-        cols = Me.Width \ TSize.Width
-        rows = Math.Ceiling(btnList.Count / cols)
+        ' Rows are computable once ButtonSize.Width is nonzero and the control is at least one
+        ' button wide; until then the layout stays as it was.
+        If TSize.Width > 0 AndAlso Me.Width >= TSize.Width Then
+            cols = Me.Width \ TSize.Width
+            rows = Math.Ceiling(btnList.Count / cols)
+        End If
         Init()
     End Sub
     Sub AddButton(ByVal str As String)
@@ -109,6 +111,7 @@ Partial Public Class ButtonGrid
     End Sub
     Public Sub RemoveButton(ByVal btn As GridBtn)
         btnList.Remove(btn)
+        Init()
     End Sub
 
     Function GetButtonFromPoint(ByVal pt As Point) As Integer
@@ -116,7 +119,7 @@ Partial Public Class ButtonGrid
         ' coordinates. With ButtonSize 80x40, StartP.Y -100 and pt.Y 30, the line is 130 \ 40 = 3.
         Dim line As Integer = (pt.Y - StartP.Y) \ TSize.Height
         Dim colCount As Integer = Me.Width \ TSize.Width
-        If pt.X <= colCount * TSize.Width And pt.Y + StartP.Y <= (line + 1) * TSize.Height Then
+        If pt.X < colCount * TSize.Width And pt.Y + StartP.Y <= (line + 1) * TSize.Height Then
             ' Buttons fill row by row, colCount per row, the same order DrawImg lays them out. The
             ' result is -1 for points past the last button.
             Dim index As Integer = line * colCount + pt.X \ TSize.Width
@@ -142,8 +145,10 @@ Partial Public Class ButtonGrid
         End Get
         Set(ByVal value As Size)
             TSize = value
-            cols = Me.Width \ TSize.Width
-            rows = Math.Ceiling(btnList.Count / cols)
+            If TSize.Width > 0 AndAlso Me.Width >= TSize.Width Then
+                cols = Me.Width \ TSize.Width
+                rows = Math.Ceiling(btnList.Count / cols)
+            End If
             Init()
         End Set
     End Property
@@ -240,6 +245,11 @@ Partial Public Class ButtonGrid
             If index < btnList.Count And index > -1 Then
                 btnList(index).BtnState = ButtonState.MouseMove
             End If
+            If UpBtn.Rect.Contains(e.Location) Then
+                UpBtn.BtnState = ButtonState.MouseMove
+            Else
+                UpBtn.BtnState = ButtonState.Normal
+            End If
             If downBtn.Rect.Contains(e.Location) Then
                 downBtn.BtnState = ButtonState.MouseMove
             Else
@@ -300,8 +310,9 @@ Partial Public Class ButtonGrid
     Private Sub DrawImg()
         Try
             Dim tmpStart As Point = StartP
-            ' Timg is allocated once, at the control's size at that moment, and every paint
-            ' redraws it whole.
+            ' Timg is allocated at the control's size, again whenever that size changes, and every
+            ' paint redraws it whole.
+            If Timg IsNot Nothing AndAlso Timg.Size <> Me.Size Then Timg.Dispose() : Timg = Nothing
             If Timg Is Nothing Then Timg = New Bitmap(Me.Width, Me.Height)
             Using g As Graphics = Graphics.FromImage(Timg)
                 g.Clear(Me.BackColor)
@@ -326,6 +337,7 @@ Partial Public Class ButtonGrid
                     Dim BB As New SolidBrush(R2.ForeColor)
                     ' Text is centred in the cell and nudged down by 1 px.
                     g.DrawString(R2.Text, Me.Font, BB, tmpStart.X + (r.Width - RectF.Width) \ 2, tmpStart.Y + (r.Height - RectF.Height) \ 2 + 1)
+                    BB.Dispose()
                     tmpStart.Offset(TSize.Width, 0)
                     ' Wraps to the next row once a full button no longer fits. This keeps the
                     ' layout consistent with cols = Width \ ButtonSize.Width.
@@ -361,7 +373,11 @@ Partial Public Class ButtonGrid
                     End Select
 
                 End If
-                If _BorderStyle Then g.DrawRectangle(New Pen(Me.ForeColor), New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+                If _BorderStyle Then
+                    Using borderPen As New Pen(Me.ForeColor)
+                        g.DrawRectangle(borderPen, New Rectangle(0, 0, Me.Width - 1, Me.Height - 1))
+                    End Using
+                End If
             End Using
         Catch ex As Exception
 
