@@ -214,10 +214,11 @@ Public Class Form1
 
             gIns.DrawRectangle(Pens.Transparent, New Rectangle(0, 0, Width, 20))
 
-            gIns.DrawImage(My.Resources.时时彩横标, New Rectangle(Point.Empty, bmpIns.Size), _
+            gIns.DrawImage(bmpIns, New Rectangle(Point.Empty, bmpIns.Size), _
                            New Rectangle(Point.Empty, bmpIns.Size), _
                            GraphicsUnit.Pixel)
             gIns.Dispose()
+            bmpIns.Dispose()
             ReleaseDC(m.HWnd, dc)
             Return
         End If
