@@ -40,15 +40,19 @@ Public Class MyQQface
     Private Sub QQface_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Dim sy As Integer = e.Y \ 24
         Dim sx As Integer = e.X \ 24
+        ' These Static locals keep the last hovered cell between calls, so the tooltip and
+        ' redraw happen only when the cursor enters a new cell.
+        Static cx, cy As Integer
         If sy * 12 + sx < 82 Then
-            ' These Static locals keep the last hovered cell between calls, so the tooltip and
-            ' redraw happen only when the cursor enters a new cell.
-            Static cx, cy As Integer
             If (cx <> sx) Or (cy <> sy) Then
                 cx = sx : cy = sy
                 Me.ToolTip1.Show(strlst(sx + sy * 12), Me, (sx + 1) * 24, (sy + 1) * 24)
                 Draw(sx, sy)
             End If
+        ElseIf cx > -1 Then
+            ' Past the last face Draw hides the preview, the highlight and the tooltip once.
+            cx = -1
+            Draw(sx, sy)
         End If
     End Sub
     Private Sub QQface_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
