@@ -413,9 +413,11 @@ NextNumber:
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Try
-            ' SetText throws on an empty string or a busy clipboard; the error is swallowed, so
-            ' the copy silently does nothing.
+            ' SetText throws on an empty string, which copies nothing, or on a busy clipboard,
+            ' which is reported.
             My.Computer.Clipboard.SetText(RichTextBox1.Text)
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
