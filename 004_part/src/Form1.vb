@@ -32,15 +32,15 @@ Partial Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Ticked texts become filter values, so each checkbox text must be unique within its
         ' panel. A duplicate shows the panel and checkbox names and aborts the run.
-        For Each ogj As Control In FlowLayoutPanel1.Controls
-            If TypeOf ogj Is panelex Then
+        For Each ctl As Control In FlowLayoutPanel1.Controls
+            If TypeOf ctl Is panelex Then
                 Dim hs As Hashtable = New Hashtable
-                For Each og3 As Control In ogj.Controls
-                    If TypeOf og3 Is CheckBox Then
-                        If hs.ContainsKey(og3.Text) = False Then
-                            hs.Add(og3.Text, og3.Name)
+                For Each child As Control In ctl.Controls
+                    If TypeOf child Is CheckBox Then
+                        If hs.ContainsKey(child.Text) = False Then
+                            hs.Add(child.Text, child.Name)
                         Else
-                            MsgBox(ogj.Name & "   " & og3.Name)
+                            MsgBox(ctl.Name & "   " & child.Name)
                             Exit Sub
                         End If
                     End If
@@ -49,15 +49,15 @@ Partial Public Class Form1
             End If
         Next
 
-        For Each ogj As Control In FlowLayoutPanel2.Controls
-            If TypeOf ogj Is panelex Then
+        For Each ctl As Control In FlowLayoutPanel2.Controls
+            If TypeOf ctl Is panelex Then
                 Dim hs As Hashtable = New Hashtable
-                For Each og3 As Control In ogj.Controls
-                    If TypeOf og3 Is CheckBox Then
-                        If hs.ContainsKey(og3.Text) = False Then
-                            hs.Add(og3.Text, og3.Name)
+                For Each child As Control In ctl.Controls
+                    If TypeOf child Is CheckBox Then
+                        If hs.ContainsKey(child.Text) = False Then
+                            hs.Add(child.Text, child.Name)
                         Else
-                            MsgBox(ogj.Name & "   " & og3.Name)
+                            MsgBox(ctl.Name & "   " & child.Name)
                             Exit Sub
                         End If
                     End If
@@ -67,8 +67,7 @@ Partial Public Class Form1
         Next
         '-------------------------------------------
         Dim ischecked5 As Boolean = cbxstar5.Checked
-        Dim sstr As String = ""
-        Dim sshe As String = ""
+        Dim number As String = ""
         Dim i As Integer
 
         ' The loop below is inclusive, so this gives 100000 candidates in 5-star mode or 10000 in
@@ -80,88 +79,87 @@ Partial Public Class Form1
         End If
         '---------------------------------------------
 
-        Dim quequelist As List(Of SSinfo) = New List(Of SSinfo)()
+        Dim infoList As List(Of SSinfo) = New List(Of SSinfo)()
         ' Casts every child to panelex; any other control type placed in these layouts would throw
         ' here.
         For Each f As panelex In FlowLayoutPanel1.Controls
-            Dim quequeinfo As SSinfo
-            GetPLstate(f, quequeinfo.isliu, quequeinfo.value)
-            quequeinfo.name = f.Name
-            quequelist.Add(quequeinfo)
+            Dim info As SSinfo
+            GetPLstate(f, info.isliu, info.value)
+            info.name = f.Name
+            infoList.Add(info)
         Next
 
         For Each f As panelex In FlowLayoutPanel2.Controls
-            Dim quequeinfo As SSinfo
-            GetPLstate(f, quequeinfo.isliu, quequeinfo.value)
-            quequeinfo.name = f.Name
-            quequelist.Add(quequeinfo)
+            Dim info As SSinfo
+            GetPLstate(f, info.isliu, info.value)
+            info.name = f.Name
+            infoList.Add(info)
         Next
 
         '---------------------------------------------------------------
         Dim sb As Text.StringBuilder = New System.Text.StringBuilder()
         Dim k, j As Integer
         Dim num As Integer = 0
-        Dim shetook As String = ""
-        Dim shetoow As String = ""
-        Dim sheto10 As String = ""
-        Dim shetodd As String = ""
-        Dim shetoxs As String = ""
+        Dim span As String = ""
+        Dim oddEven As String = ""
+        Dim sum As String = ""
+        Dim bigSmall As String = ""
+        Dim sumTail As String = ""
         Dim k1 As Integer = 0
         For k1 = 0 To i
             If ischecked5 Then
                 ' Leading zeros keep every candidate at full width so the Substring positions line
                 ' up, e.g. 7 becomes "0007".
-                sshe = k1.ToString.PadLeft(5, "0")
+                number = k1.ToString.PadLeft(5, "0")
             Else
-                sshe = k1.ToString.PadLeft(4, "0")
+                number = k1.ToString.PadLeft(4, "0")
             End If
 
             Try
-                shetook = ""
+                span = ""
                 Dim max1 As Integer = 0
                 ' Span is the largest absolute difference over all digit pairs, e.g. "0379" gives
-                ' 9 - 0 = 9. With at least four digits there is always a pair, so shetook is
+                ' 9 - 0 = 9. With at least four digits there is always a pair, so span is
                 ' always set.
-                For j = 0 To sshe.Length - 2
-                    For k = sshe.Length - 1 To j + 1 Step -1
-                        Dim num1 As Integer = Math.Abs(Val(sshe.Chars(j)) - Val(sshe.Chars(k)))
-                        If num1.ToString > max1 Then
-                            Dim num2 As Integer = Math.Abs(Val(sshe.Chars(j)) - Val(sshe.Chars(k)))
-                            max1 = num2.ToString
+                For j = 0 To number.Length - 2
+                    For k = number.Length - 1 To j + 1 Step -1
+                        Dim diff As Integer = Math.Abs(Val(number.Chars(j)) - Val(number.Chars(k)))
+                        If diff > max1 Then
+                            max1 = diff
                         End If
-                        shetook = max1.ToString
+                        span = max1.ToString
                     Next
                 Next
 
-                shetoow = ""
-                shetodd = ""
-                Dim num7 As Integer = 0
+                oddEven = ""
+                bigSmall = ""
+                Dim digitSum As Integer = 0
                 ' One pass builds the digit sum and both patterns. A digit below 5 counts as 小 and
                 ' an even digit as 双, so "0379" gives sum 19, 小小大大 and 双单单单.
-                For j = 0 To sshe.Length - 1
-                    Dim num6 As Integer = Val(sshe.Chars(j))
-                    num7 += num6
-                    If num6 < 5 Then
-                        shetodd += "小"
+                For j = 0 To number.Length - 1
+                    Dim digit As Integer = Val(number.Chars(j))
+                    digitSum += digit
+                    If digit < 5 Then
+                        bigSmall += "小"
                     Else
-                        shetodd += "大"
+                        bigSmall += "大"
                     End If
-                    If num6 Mod 2 = 0 Then
-                        shetoow += "双"
+                    If digit Mod 2 = 0 Then
+                        oddEven += "双"
                     Else
-                        shetoow += "单"
+                        oddEven += "单"
                     End If
                 Next
-                sheto10 = num7.ToString
-                ' Sum tail is the last character of the sum, e.g. 19 gives "9". sheto10 keeps the
+                sum = digitSum.ToString
+                ' Sum tail is the last character of the sum, e.g. 19 gives "9"; sum keeps the
                 ' full sum for the 和值 panels.
-                shetoxs = Microsoft.VisualBasic.Right(sheto10, 1)
+                sumTail = Microsoft.VisualBasic.Right(sum, 1)
             Catch ex As Exception
 
             End Try
             ' A candidate is listed only if it passes every panel; a failed panel jumps to
             ' NextNumber, which skips both the append and the count.
-            For Each ssin As SSinfo In quequelist
+            For Each ssin As SSinfo In infoList
                 Dim isok As Boolean = True
                 '球号态
                 If ssin.value = Nothing Then
@@ -176,56 +174,56 @@ Partial Public Class Form1
                                 ' Matches a ticked digit anywhere in the number, not at a fixed
                                 ' position.
                                 For Each onstr In strvalue
-                                    If sshe.IndexOf(onstr) > -1 Then isok = False : Exit For
+                                    If number.IndexOf(onstr) > -1 Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If sshe.IndexOf(onstr) > -1 Then GoTo NextNumber
+                                    If number.IndexOf(onstr) > -1 Then GoTo NextNumber
                                 Next
                             End If
                         Case "pl1"
                             If ssin.isliu = True Then
                                 For Each onstr In strvalue
-                                    If sshe.Substring(0, 1) = onstr Then isok = False : Exit For
+                                    If number.Substring(0, 1) = onstr Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If sshe.Substring(0, 1) = onstr Then GoTo NextNumber
+                                    If number.Substring(0, 1) = onstr Then GoTo NextNumber
                                 Next
                             End If
                         Case "pl2"
                             If ssin.isliu = True Then
                                 For Each onstr In strvalue
-                                    If sshe.Substring(1, 1) = onstr Then isok = False : Exit For
+                                    If number.Substring(1, 1) = onstr Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If sshe.Substring(1, 1) = onstr Then GoTo NextNumber
+                                    If number.Substring(1, 1) = onstr Then GoTo NextNumber
                                 Next
                             End If
                         Case "pl3"
                             If ssin.isliu = True Then
                                 For Each onstr In strvalue
-                                    If sshe.Substring(2, 1) = onstr Then isok = False : Exit For
+                                    If number.Substring(2, 1) = onstr Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If sshe.Substring(2, 1) = onstr Then GoTo NextNumber
+                                    If number.Substring(2, 1) = onstr Then GoTo NextNumber
                                 Next
                             End If
                         Case "pl4"
                             If ssin.isliu = True Then
                                 For Each onstr In strvalue
-                                    If sshe.Substring(3, 1) = onstr Then isok = False : Exit For
+                                    If number.Substring(3, 1) = onstr Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If sshe.Substring(3, 1) = onstr Then GoTo NextNumber
+                                    If number.Substring(3, 1) = onstr Then GoTo NextNumber
                                 Next
                             End If
                         Case "pl5"
@@ -235,12 +233,12 @@ Partial Public Class Form1
                             If ischecked5 Then
                                 If ssin.isliu = True Then
                                     For Each onstr In strvalue
-                                        If sshe.Substring(4, 1) = onstr Then isok = False : Exit For
+                                        If number.Substring(4, 1) = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If sshe.Substring(4, 1) = onstr Then GoTo NextNumber
+                                        If number.Substring(4, 1) = onstr Then GoTo NextNumber
                                     Next
                                 End If
                             End If
@@ -249,35 +247,35 @@ Partial Public Class Form1
                                 For Each onstr In strvalue
                                     ' The span is a single digit (0–9), so this substring test
                                     ' behaves as an exact match for single-digit values.
-                                    If shetook.IndexOf(onstr) > -1 Then isok = False : Exit For
+                                    If span.IndexOf(onstr) > -1 Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If shetook.IndexOf(onstr) > -1 Then GoTo NextNumber
+                                    If span.IndexOf(onstr) > -1 Then GoTo NextNumber
                                 Next
                             End If
                         Case "plhe"
                             If ssin.isliu = True Then
                                 For Each onstr In strvalue
-                                    If shetoxs = onstr Then isok = False : Exit For
+                                    If sumTail = onstr Then isok = False : Exit For
                                 Next
                                 If isok Then GoTo NextNumber
                             Else
                                 For Each onstr In strvalue
-                                    If shetoxs = onstr Then GoTo NextNumber
+                                    If sumTail = onstr Then GoTo NextNumber
                                 Next
                             End If
                         Case "plhezhi4"
                             If ischecked5 = False Then
                                 If ssin.isliu = True Then
                                     For Each onstr In strvalue
-                                        If sheto10 = onstr Then isok = False : Exit For
+                                        If sum = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If sheto10 = onstr Then GoTo NextNumber
+                                        If sum = onstr Then GoTo NextNumber
                                     Next
                                 End If
                             End If
@@ -285,12 +283,12 @@ Partial Public Class Form1
                             If ischecked5 Then
                                 If ssin.isliu = True Then
                                     For Each onstr In strvalue
-                                        If sheto10 = onstr Then isok = False : Exit For
+                                        If sum = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If sheto10 = onstr Then GoTo NextNumber
+                                        If sum = onstr Then GoTo NextNumber
                                     Next
                                 End If
                             End If
@@ -301,12 +299,12 @@ Partial Public Class Form1
                                         ' The whole pattern must equal the checkbox text, so
                                         ' pattern checkboxes need one character per digit, e.g.
                                         ' four characters in 4-star mode.
-                                        If shetodd = onstr Then isok = False : Exit For
+                                        If bigSmall = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If shetodd = onstr Then GoTo NextNumber
+                                        If bigSmall = onstr Then GoTo NextNumber
                                     Next
                                 End If
                             End If
@@ -314,12 +312,12 @@ Partial Public Class Form1
                             If ischecked5 Then
                                 If ssin.isliu = True Then
                                     For Each onstr In strvalue
-                                        If shetodd = onstr Then isok = False : Exit For
+                                        If bigSmall = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If shetodd = onstr Then GoTo NextNumber
+                                        If bigSmall = onstr Then GoTo NextNumber
                                     Next
                                 End If
                             End If
@@ -327,12 +325,12 @@ Partial Public Class Form1
                             If ischecked5 = False Then
                                 If ssin.isliu = True Then
                                     For Each onstr In strvalue
-                                        If shetoow = onstr Then isok = False : Exit For
+                                        If oddEven = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If shetoow = onstr Then GoTo NextNumber
+                                        If oddEven = onstr Then GoTo NextNumber
                                     Next
                                 End If
                             End If
@@ -340,12 +338,12 @@ Partial Public Class Form1
                             If ischecked5 Then
                                 If ssin.isliu = True Then
                                     For Each onstr In strvalue
-                                        If shetoow = onstr Then isok = False : Exit For
+                                        If oddEven = onstr Then isok = False : Exit For
                                     Next
                                     If isok Then GoTo NextNumber
                                 Else
                                     For Each onstr In strvalue
-                                        If shetoow = onstr Then GoTo NextNumber
+                                        If oddEven = onstr Then GoTo NextNumber
                                     Next
                                 End If
 
@@ -355,7 +353,7 @@ Partial Public Class Form1
                 End If
             Next
             ' Output is space-separated numbers, and num counts them for the label.
-            sb.Append(sshe)
+            sb.Append(number)
             sb.Append(" ")
             num += 1
 NextNumber:
@@ -373,21 +371,21 @@ NextNumber:
     ''' </summary>
     Public Function GetPLstate(ByVal pl As panelex, ByRef IsLiu As Boolean, ByRef CheckedValue As String) As Boolean
         Dim str As String = ""
-        For Each ogj As Control In pl.Controls
-            If TypeOf ogj Is RadioButton Then
+        For Each ctl As Control In pl.Controls
+            If TypeOf ctl Is RadioButton Then
                 ' IsLiu follows the radio button captioned 留. If the panel has no such radio,
                 ' IsLiu is left unchanged.
-                If ogj.Text = "留" Then
-                    If DirectCast(ogj, RadioButton).Checked = True Then
+                If ctl.Text = "留" Then
+                    If DirectCast(ctl, RadioButton).Checked = True Then
                         IsLiu = True
                     Else
                         IsLiu = False
                     End If
 
                 End If
-            ElseIf TypeOf ogj Is CheckBox Then
-                If DirectCast(ogj, CheckBox).Checked = True Then
-                    str += ogj.Text & " "
+            ElseIf TypeOf ctl Is CheckBox Then
+                If DirectCast(ctl, CheckBox).Checked = True Then
+                    str += ctl.Text & " "
                 End If
             End If
         Next
@@ -399,7 +397,7 @@ NextNumber:
     ''' Only changes visibility. The filter loop checks the mode separately, so hidden panels keep
     ''' their ticks but are not applied.
     ''' </summary>
-    Private Sub tsbstar4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxstar4.CheckedChanged, cbxstar5.CheckedChanged
+    Private Sub cbxstar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxstar4.CheckedChanged, cbxstar5.CheckedChanged
         pl5.Visible = cbxstar5.Checked
 
         plhezhi4.Visible = cbxstar4.Checked
@@ -411,7 +409,7 @@ NextNumber:
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Try
             ' SetText throws on an empty string, which copies nothing, or on a busy clipboard,
             ' which is reported.
@@ -443,8 +441,8 @@ NextNumber:
     End Sub
 
     Private Sub SetPanelChecks(ByVal sender As Object, ByVal value As Boolean)
-        For Each ogj As Control In DirectCast(sender, Control).Parent.Controls
-            If TypeOf ogj Is CheckBox Then DirectCast(ogj, CheckBox).Checked = value
+        For Each ctl As Control In DirectCast(sender, Control).Parent.Controls
+            If TypeOf ctl Is CheckBox Then DirectCast(ctl, CheckBox).Checked = value
         Next
     End Sub
 
