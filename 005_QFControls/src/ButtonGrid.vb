@@ -209,8 +209,8 @@ Partial Public Class ButtonGrid
             UpBtn.BtnState = ButtonState.MouseDown
             ' Each press of the up button scrolls 2 percent, clamped to 0..100.
             scrollValue = Math.Min(Math.Max(scrollValue - 2, 0), 100)
-            Dim tmpSliderLocate As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
-            sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, tmpSliderLocate, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
+            Dim sliderTop As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
+            sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, sliderTop, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
             StartP.Y = -((Length - Me.Height) * scrollValue) / 100
         Else
             UpBtn.BtnState = ButtonState.Normal
@@ -218,8 +218,8 @@ Partial Public Class ButtonGrid
         If downBtn.Rect.Contains(e.Location) Then
             downBtn.BtnState = ButtonState.MouseDown
             scrollValue = Math.Min(Math.Max(scrollValue + 2, 0), 100)
-            Dim tmpSliderLocate As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
-            sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, tmpSliderLocate, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
+            Dim sliderTop As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
+            sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, sliderTop, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
             StartP.Y = -((Length - Me.Height) * scrollValue) / 100
         Else
             downBtn.BtnState = ButtonState.Normal
@@ -303,7 +303,7 @@ Partial Public Class ButtonGrid
         e.Graphics.DrawImage(Timg, Point.Empty)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ButtonGrid_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Init()
 
     End Sub
@@ -318,26 +318,26 @@ Partial Public Class ButtonGrid
                 g.Clear(Me.BackColor)
                 g.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
                 g.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
-                Dim RectF As SizeF
+                Dim textSize As SizeF
                 Dim r As Rectangle
                 For index As Integer = 0 To btnList.Count - 1
-                    Dim R2 As GridBtn
-                    R2 = btnList(index)
+                    Dim btn As GridBtn
+                    btn = btnList(index)
                     r = New Rectangle(tmpStart, TSize)
                     ' A checked button is painted with the MouseDown image, whatever its hover
                     ' state.
-                    If R2.Checked OrElse R2.BtnState = ButtonState.MouseDown Then
+                    If btn.Checked OrElse btn.BtnState = ButtonState.MouseDown Then
                         g.DrawImage(ButtonMouseDownImg, r)
-                    ElseIf R2.BtnState = ButtonState.MouseMove Then
+                    ElseIf btn.BtnState = ButtonState.MouseMove Then
                         g.DrawImage(ButtonMouseMoveImg, r)
                     Else
                         g.DrawImage(ButtonNormalImg, r)
                     End If
-                    RectF = g.MeasureString(R2.Text, Me.Font)
-                    Dim BB As New SolidBrush(R2.ForeColor)
+                    textSize = g.MeasureString(btn.Text, Me.Font)
+                    Dim textBrush As New SolidBrush(btn.ForeColor)
                     ' Text is centred in the cell and nudged down by 1 px.
-                    g.DrawString(R2.Text, Me.Font, BB, tmpStart.X + (r.Width - RectF.Width) \ 2, tmpStart.Y + (r.Height - RectF.Height) \ 2 + 1)
-                    BB.Dispose()
+                    g.DrawString(btn.Text, Me.Font, textBrush, tmpStart.X + (r.Width - textSize.Width) \ 2, tmpStart.Y + (r.Height - textSize.Height) \ 2 + 1)
+                    textBrush.Dispose()
                     tmpStart.Offset(TSize.Width, 0)
                     ' Wraps to the next row once a full button no longer fits. This keeps the
                     ' layout consistent with cols = Width \ ButtonSize.Width.
@@ -409,23 +409,23 @@ Partial Public Class ButtonGrid
         ' This is the inverse of CaleFromScrollValue. With Length 600, Height 248 and StartP.Y
         ' -176, the result is 50.
         scrollValue = (-StartP.Y) * 100 / (Length - Me.Height)
-        Dim tmpSliderLocate As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
-        sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, tmpSliderLocate, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
+        Dim sliderTop As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
+        sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, sliderTop, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
 
 
     End Sub
     Private Sub CaleFromScrollValue()
         ' Track = Height minus up, down and slider heights. With Height 248, buttons 20 and slider
         ' 40, the track is 168, so at 50 the slider top is 84 + 20 = 104.
-        Dim tmpSliderLocate As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
-        sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, tmpSliderLocate, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
+        Dim sliderTop As Integer = scrollValue * (Me.Height - UpBtn.Rect.Height - downBtn.Rect.Height - sliderBtn.Rect.Height) / 100 + UpBtn.Rect.Height
+        sliderBtn.Rect = New Rectangle(sliderBtn.Rect.X, sliderTop, sliderBtn.Rect.Width, sliderBtn.Rect.Height)
         ' Content offset is a percentage of the overflow. With Length 600, Height 248 and 50,
         ' StartP.Y is -176.
         StartP.Y = -((Length - Me.Height) * scrollValue) / 100
 
     End Sub
 
-    Private Sub JhGrid_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub ButtonGrid_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         ' Releasing after grabbing the slider only ends the slider drag; no click or flick
         ' follows.
         If DisplayScroll AndAlso ClickScrollBotton Then
@@ -449,16 +449,16 @@ Partial Public Class ButtonGrid
                 ' Raised even when index is -1, that is, a click on empty space.
                 RaiseEvent Click(Me, index, e)
             Else
-                Dim tmpW As Integer = e.Y - ClickP.Y
-                Dim tmpw2 As Integer = My.Computer.Clock.TickCount - clicktime
+                Dim range As Integer = e.Y - ClickP.Y
+                Dim elapsed As Integer = My.Computer.Clock.TickCount - clicktime
                 ' Velocity is drag distance times 10 over elapsed milliseconds, which gives pixels
                 ' per 10 ms and matches Timer2's 10 ms interval. For example, 80 px in 50 ms gives
                 ' 16, which is above 7, so it counts as a flick and xl is set to the full 80 px
                 ' drag.
-                xl = tmpW * 10 / tmpw2
+                xl = range * 10 / elapsed
                 If Math.Abs(xl) > 7 Then
 
-                    xl = tmpW
+                    xl = range
                     Timer2.Enabled = True
                     Exit Sub
                 End If
@@ -491,7 +491,7 @@ Partial Public Class ButtonGrid
 
     End Sub
 
-    Private Sub JHgrid_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
+    Private Sub ButtonGrid_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
         For Each p As GridBtn In btnList
             p.BtnState = ButtonState.Normal
         Next
