@@ -39,7 +39,7 @@ Public Class JHgrid
         AddHandler Me.MouseWheel, AddressOf me_MouseWheel
         AddHandler Me.MouseUp, AddressOf JhGrid_MouseUp
         AddHandler Me.MouseLeave, AddressOf JHgrid_MouseLeave
-        AddHandler Me.Load, AddressOf Form1_Load
+        AddHandler Me.Load, AddressOf JHgrid_Load
     End Sub
 
     ''' <summary>
@@ -317,7 +317,7 @@ Public Class JHgrid
         e.Graphics.DrawImage(Timg, Point.Empty)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JHgrid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Init()
     End Sub
 

@@ -7,7 +7,6 @@ Public Class KJnumber
     ''' Text to draw; each character selects one image from Images.
     ''' </summary>
     Private _value As String, _BackImage As Bitmap
-    Private _RECTarr As List(Of Rectangle)
 
     ''' <summary>
     ''' Setting a bitmap with positive width and height also resizes the control to it.
@@ -90,7 +89,7 @@ Public Class KJnumber
     End Sub
 
     Sub Draw(ByVal gr As Graphics)
-        Dim drawx As Integer = StartDrawPoint.X, backimg As Bitmap
+        Dim drawx As Integer = StartDrawPoint.X
         If Not _BackImage Is Nothing Then
             ' Drawn at its own size from the top-left corner, not stretched to the control.
             gr.DrawImage(_BackImage, New Rectangle(Point.Empty, _BackImage.Size))
@@ -100,7 +99,7 @@ Public Class KJnumber
         If (Not _value = Nothing) Then
             Try
                 ' An empty Images collection throws here and no digits are drawn.
-                Dim maxSize As Bitmap = _images.Item(0).Image
+                Dim firstImage As Bitmap = _images.Item(0).Image
                 For i = 0 To _value.Length - 1
                     Dim chr As String = _value(i), Img As Bitmap
                     ' A character is looked up by key first, then as an index; see ImgCollection.

@@ -35,7 +35,7 @@ Public Class MoNi
     ''' </summary>
     ''' <param name="index"></param>
     ''' <remarks></remarks>
-    Private Sub MyTabcontrol1_SelectedIndexChanged(ByVal index As Integer) Handles tbType.SelectedIndexChanged
+    Private Sub tbType_SelectedIndexChanged(ByVal index As Integer) Handles tbType.SelectedIndexChanged
         Me.tbContent.Tabs.Clear()
         Select Case Me.tbType.SelectTabIndex
             Case 0 '一星
@@ -352,7 +352,6 @@ Public Class MoNi
 
         Dim info As New NumberInfo
 
-        Dim ss(4) As String
         info.Name = nm
         ' nm must be a BettingType name without its "CQ" prefix. Any other name makes Enum.Parse
         ' throw ArgumentException, and nothing here catches it.
@@ -463,7 +462,7 @@ Public Class MoNi
         info.Name = Me.tbContent.Tabs(Me.tbContent.SelectTabIndex).Text
 
         ' The selected tab's text, prefixed with "CQ", must parse as a BettingType name, so the
-        ' tab captions added in MyTabcontrol1_SelectedIndexChanged and the enum names have to stay
+        ' tab captions added in tbType_SelectedIndexChanged and the enum names have to stay
         ' in step.
         Select Case CType([Enum].Parse(GetType(BettingType), "CQ" & info.Name), BettingType)
             Case BettingType.CQ后三复式, BettingType.CQ后二复式, BettingType.CQ前三复式,
