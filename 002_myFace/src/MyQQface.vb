@@ -5,8 +5,6 @@ Public Class MyQQface
     Private img As Bitmap
     Public imglst As New List(Of System.Drawing.Bitmap)
     Public strlst As New List(Of String)
-    Private cx As Integer
-    Private cy As Integer
     Public Delegate Sub CliceFace(ByVal face As FaceEventArgs)
     Public Delegate Sub HideMe()
     Public Event MyHide As HideMe
@@ -88,9 +86,7 @@ Public Class MyQQface
             If sx < 3 Then PictureBox1.Left = 241
             If sx > 6 Then PictureBox1.Left = 0
             PictureBox1.Visible = True
-            Dim st As String = "_" + CStr(sy * 10 + sx + 1).PadLeft(2, "0")
             PictureBox1.Image = imglst(sy * 12 + sx)
-        Else
         End If
         Me.Invalidate()
         g.Dispose()
